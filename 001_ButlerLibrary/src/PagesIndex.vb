@@ -2,7 +2,7 @@
 ''' Each function returns page numbers only. The reading or writing of those pages happens
 ''' elsewhere.
 ''' </summary>
-Module PagesIndex
+Public Module PagesIndex
     ''' <summary>
     ''' Pages come back in ascending order: 0, 6, 8, 10, 11, 20 to 35, 40, 41, then 100 to 299. A
     ''' new array is built on every call, so a caller may change it without affecting later calls.
