@@ -101,6 +101,17 @@ Public Sub Raise(ByVal [event] As [Delegate], ByVal data As Object())
 End Sub
 
 ''' <summary>
+''' Runs the action on the control's thread: directly when already there, else through Invoke.
+''' </summary>
+Public Sub InvokeControl(Of T As Control)(ByVal control As T, ByVal action As Action(Of T))
+    If control.InvokeRequired Then
+        control.Invoke(action, control)
+    Else
+        action(control)
+    End If
+End Sub
+
+''' <summary>
 ''' Returns the file's MD5 as 32 uppercase hex digits, or an empty string on any error. The whole
 ''' file is read into memory.
 ''' </summary>
