@@ -646,6 +646,10 @@ Partial Public Class ClassSettings
                 namePages.Add(names)
                 numberPages.Add(numbers)
             Next
+            ' Pages past the new list are cleared, so a removed user does not come back.
+            For pageIndex = 100 To 299
+                myEEPROM.WritePage(pageIndex, "")
+            Next
             pageIndex = 100
             For Each numberPage As String In numberPages
                 myEEPROM.WritePage(pageIndex, numberPage)
