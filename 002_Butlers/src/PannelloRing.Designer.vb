@@ -44,7 +44,7 @@ Partial Class PannelloRing
         Me.AdvancedPanel1.Controls.Add(Me.LabelMain)
         Me.AdvancedPanel1.Location = New System.Drawing.Point(0, 0)
         Me.AdvancedPanel1.Name = "AdvancedPanel1"
-        Me.AdvancedPanel1.Size = New System.Drawing.Size(570, 26)
+        Me.AdvancedPanel1.Size = New System.Drawing.Size(540, 26)
         Me.AdvancedPanel1.TabIndex = 0
         '
         'LabelMain
@@ -52,7 +52,7 @@ Partial Class PannelloRing
         Me.LabelMain.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LabelMain.Location = New System.Drawing.Point(12, 2)
         Me.LabelMain.Name = "LabelMain"
-        Me.LabelMain.Size = New System.Drawing.Size(540, 19)
+        Me.LabelMain.Size = New System.Drawing.Size(510, 19)
         Me.LabelMain.TabIndex = 0
         Me.LabelMain.Text = "Ring function"
         Me.LabelMain.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -72,7 +72,7 @@ Partial Class PannelloRing
         Me.AdvancedPanel2.Controls.Add(Me.DataGridView1)
         Me.AdvancedPanel2.Location = New System.Drawing.Point(0, 29)
         Me.AdvancedPanel2.Name = "AdvancedPanel2"
-        Me.AdvancedPanel2.Size = New System.Drawing.Size(570, 420)
+        Me.AdvancedPanel2.Size = New System.Drawing.Size(540, 400)
         Me.AdvancedPanel2.TabIndex = 1
         '
         'RadioButtonOff
@@ -103,7 +103,7 @@ Partial Class PannelloRing
         '
         'LabelPulse
         '
-        Me.LabelPulse.Location = New System.Drawing.Point(330, 12)
+        Me.LabelPulse.Location = New System.Drawing.Point(310, 12)
         Me.LabelPulse.Name = "LabelPulse"
         Me.LabelPulse.Size = New System.Drawing.Size(140, 20)
         Me.LabelPulse.TabIndex = 3
@@ -111,19 +111,19 @@ Partial Class PannelloRing
         '
         'NumericPulse
         '
-        Me.NumericPulse.Location = New System.Drawing.Point(476, 10)
+        Me.NumericPulse.Location = New System.Drawing.Point(456, 10)
         Me.NumericPulse.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         Me.NumericPulse.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.NumericPulse.Name = "NumericPulse"
-        Me.NumericPulse.Size = New System.Drawing.Size(70, 22)
+        Me.NumericPulse.Size = New System.Drawing.Size(60, 22)
         Me.NumericPulse.TabIndex = 4
         Me.NumericPulse.Value = New Decimal(New Integer() {5, 0, 0, 0})
         '
         'CheckBoxFeedback
         '
-        Me.CheckBoxFeedback.Location = New System.Drawing.Point(330, 40)
+        Me.CheckBoxFeedback.Location = New System.Drawing.Point(310, 40)
         Me.CheckBoxFeedback.Name = "CheckBoxFeedback"
-        Me.CheckBoxFeedback.Size = New System.Drawing.Size(220, 20)
+        Me.CheckBoxFeedback.Size = New System.Drawing.Size(210, 20)
         Me.CheckBoxFeedback.TabIndex = 5
         Me.CheckBoxFeedback.Text = "Reply with an SMS"
         '
@@ -131,7 +131,7 @@ Partial Class PannelloRing
         '
         Me.LabelPulseText.Location = New System.Drawing.Point(14, 88)
         Me.LabelPulseText.Name = "LabelPulseText"
-        Me.LabelPulseText.Size = New System.Drawing.Size(530, 18)
+        Me.LabelPulseText.Size = New System.Drawing.Size(500, 18)
         Me.LabelPulseText.TabIndex = 6
         Me.LabelPulseText.Text = "SMS text for the pulse"
         '
@@ -141,7 +141,7 @@ Partial Class PannelloRing
         Me.SmsTextboxPulse.MaxLength = 60
         Me.SmsTextboxPulse.Multiline = True
         Me.SmsTextboxPulse.Name = "SmsTextboxPulse"
-        Me.SmsTextboxPulse.Size = New System.Drawing.Size(540, 44)
+        Me.SmsTextboxPulse.Size = New System.Drawing.Size(510, 44)
         Me.SmsTextboxPulse.TabIndex = 7
         '
         'LabelUsers
@@ -149,7 +149,7 @@ Partial Class PannelloRing
         Me.LabelUsers.Font = New System.Drawing.Font("Segoe UI", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LabelUsers.Location = New System.Drawing.Point(14, 162)
         Me.LabelUsers.Name = "LabelUsers"
-        Me.LabelUsers.Size = New System.Drawing.Size(530, 18)
+        Me.LabelUsers.Size = New System.Drawing.Size(500, 18)
         Me.LabelUsers.TabIndex = 8
         Me.LabelUsers.Text = "Authorized numbers"
         '
@@ -160,7 +160,7 @@ Partial Class PannelloRing
         Me.DataGridView1.Location = New System.Drawing.Point(14, 182)
         Me.DataGridView1.Name = "DataGridView1"
         Me.DataGridView1.RowHeadersWidth = 24
-        Me.DataGridView1.Size = New System.Drawing.Size(540, 226)
+        Me.DataGridView1.Size = New System.Drawing.Size(510, 206)
         Me.DataGridView1.TabIndex = 9
         '
         'Numero
@@ -168,14 +168,14 @@ Partial Class PannelloRing
         Me.Numero.HeaderText = "Number"
         Me.Numero.MaxInputLength = 20
         Me.Numero.Name = "Numero"
-        Me.Numero.Width = 240
+        Me.Numero.Width = 230
         '
         'Nome
         '
         Me.Nome.HeaderText = "Name"
         Me.Nome.MaxInputLength = 20
         Me.Nome.Name = "Nome"
-        Me.Nome.Width = 240
+        Me.Nome.Width = 230
         '
         'PannelloRing
         '
