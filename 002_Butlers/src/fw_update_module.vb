@@ -69,8 +69,10 @@ Module fw_update_module
     Public Function ClearUpdateFiles()
         Try
             updform.Close()
-            My.Computer.FileSystem.DeleteFile(fwpath, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
-            My.Computer.FileSystem.DeleteFile(blpath, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+            ' FileIO.FileSystem itself: under Mono, My.Computer.FileSystem.DeleteFile with these options
+            ' looks for a directory of that name and deletes nothing.
+            FileIO.FileSystem.DeleteFile(fwpath, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+            FileIO.FileSystem.DeleteFile(blpath, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
         Catch ex As Exception
             Console.WriteLine(ex.Message)
         End Try
