@@ -156,17 +156,15 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' The errors Timer3 shows in turn; the first is shown at once when the shown one is gone.
+    ''' The errors Timer3 shows in turn; a new set is shown from its first error at once.
     ''' </summary>
     Private Sub ShowErrors(ByVal errors As List(Of String))
-        errors_pool = errors
-        If errors.Count = 0 Then
-            ToolStripStatusLabel1.Visible = False
-        ElseIf Not errors.Contains(ToolStripStatusLabel1.Text) Then
+        If Not errors.SequenceEqual(errors_pool) Then
+            errors_pool = errors
             errors_index = 0
-            ToolStripStatusLabel1.Text = errors(0)
-            ToolStripStatusLabel1.Visible = True
+            ToolStripStatusLabel1.Text = errors.FirstOrDefault()
         End If
+        ToolStripStatusLabel1.Visible = errors.Count > 0
     End Sub
 
     ''' <summary>
@@ -178,8 +176,9 @@ Partial Public Class Form1
         If timerblink Mod 2 = 0 Then
             errors_index = (errors_index + 1) Mod errors_pool.Count
             ToolStripStatusLabel1.Text = errors_pool(errors_index)
+        Else
+            ToolStripStatusLabel1.Text = ""
         End If
-        ToolStripStatusLabel1.Visible = (timerblink Mod 2 = 0)
     End Sub
 
     ''' <summary>
@@ -453,11 +452,17 @@ Partial Public Class Form1
     End Function
 
     ''' <summary>
-    ''' Opens the manual that ships beside the program with the system's viewer.
+    ''' Opens the manual that ships beside the program with the system's viewer (through xdg-open
+    ''' under Mono, whose shell start does not open documents).
     ''' </summary>
     Private Sub SMSB12TToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SMSB12TToolStripMenuItem.Click
+        Dim manual As String = IO.Path.Combine(My.Application.Info.DirectoryPath, "SMSB221T.pdf")
         Try
-            Process.Start(IO.Path.Combine(My.Application.Info.DirectoryPath, "SMSB221T.pdf"))
+            If Environment.OSVersion.Platform = PlatformID.Unix Then
+                Process.Start("xdg-open", ControlChars.Quote & manual & ControlChars.Quote)
+            Else
+                Process.Start(manual)
+            End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
