@@ -355,11 +355,16 @@ Partial Public Class Form1
         If Butler.FactoryReset() Then ReadDevice()
     End Sub
 
+    Private Sub ButtonReset_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonReset.Click
+        If MsgBox(CurrentLocalize.GetString("String036"), MsgBoxStyle.YesNo Or MsgBoxStyle.Question) = MsgBoxResult.Yes Then RestartDevice()
+    End Sub
+
     ''' <summary>
     ''' The box closes the link as it restarts; the next poll connects again and reads it.
     ''' </summary>
-    Private Sub ButtonReset_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonReset.Click
-        If MsgBox(CurrentLocalize.GetString("String036"), MsgBoxStyle.YesNo Or MsgBoxStyle.Question) = MsgBoxResult.Yes Then Butler.Restart()
+    Friend Sub RestartDevice()
+        Butler.Restart()
+        LinkLost()
     End Sub
 
 #End Region

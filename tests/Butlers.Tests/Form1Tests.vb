@@ -43,6 +43,9 @@ Public Class Form1Tests
         form.PollDevice()
         Assert.Equal("222222222222222", Find(Of Label)(form.PannelloStato1, "LabelImei").Text)
         Assert.Equal("Nessuna SIM inserita", form.ToolStripStatusLabel1.Text)
+        device.WriteIni("SimPresent=1" & vbLf & "ServiceAvailable=3")
+        form.PollDevice()
+        Assert.Equal("Registrazione alla rete negata", form.ToolStripStatusLabel1.Text)
 
         device.Stop()
         form.PollDevice()
@@ -118,10 +121,12 @@ Public Class Form1Tests
         form.FactoryReset()
         Assert.Equal("0000", form.PannelloAmministratori.Password)
 
-        form.Butler.Restart()
+        form.RestartDevice()
         Assert.False(form.Butler.IsConnected)
+        Assert.Equal("Nessun dispositivo collegato", form.ToolStripStatusLabel1.Text)
         form.PollDevice()
         Assert.True(form.Butler.IsConnected)
+        Assert.Equal("0000", form.PannelloAmministratori.Password)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
