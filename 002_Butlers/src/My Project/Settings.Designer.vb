@@ -40,8 +40,10 @@ Namespace My
             End Set
         End Property
 
+        ' 36pt: where DS-Digital is not installed, the font that stands in for it still fits the
+        ' analog panel's display at that size (at 48pt it draws nothing there).
         <Global.System.Configuration.UserScopedSettingAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("DS-Digital, 48pt, style=Bold")> _
+         Global.System.Configuration.DefaultSettingValueAttribute("DS-Digital, 36pt, style=Bold")> _
         Public Property Digital48() As Global.System.Drawing.Font
             Get
                 Return CType(Me("Digital48"), Global.System.Drawing.Font)
