@@ -47,6 +47,9 @@ Public Class ButlerTests
         Assert.Equal(-0.952, pt100.Temperature, 2)
         Assert.False(pt100.OutOfRange)
 
+        device.WriteIni("ADC=60000")
+        Assert.True(link.GetSensors(settings).OutOfRange)
+
         settings.adc_mode = 0
         device.WriteIni("ADC=32768")
         Assert.Equal(5.0, link.GetSensors(settings).Voltage, 3)
@@ -54,14 +57,6 @@ Public Class ButlerTests
         settings.adc_mode = 3
         device.WriteIni("ADC=0")
         Assert.Equal(4.0, link.GetSensors(settings).Current, 3)
-    End Sub
-
-    <Fact>
-    Public Sub AProbeFarOutsideItsRangeIsOutOfRange()
-        Dim settings As New ClassSettings()
-        settings.adc_mode = 4
-        device.WriteIni("ADC=60000")
-        Assert.True(link.GetSensors(settings).OutOfRange)
     End Sub
 
     <Fact>
