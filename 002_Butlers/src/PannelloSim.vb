@@ -31,7 +31,7 @@ Public Class PannelloSim
                         cmd.Resizable = DataGridViewTriState.False
                         ' Fields fill the ID, Country and GSMOperator columns by position.
                         cmd.CreateCells(Me.DataGridView1, currentRow)
-                        cmd.Height = 15
+                        cmd.Height = Me.DataGridView1.RowTemplate.Height
                         Me.DataGridView1.Rows.Add(cmd)
                     Catch ex As Microsoft.VisualBasic.FileIO.MalformedLineException
                         Console.WriteLine("Line " & ex.Message & " is invalid.  Skipping")
