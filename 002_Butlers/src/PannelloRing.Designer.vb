@@ -80,7 +80,7 @@ Partial Class PannelloRing
         Me.RadioButtonOff.Checked = True
         Me.RadioButtonOff.Location = New System.Drawing.Point(14, 10)
         Me.RadioButtonOff.Name = "RadioButtonOff"
-        Me.RadioButtonOff.Size = New System.Drawing.Size(300, 20)
+        Me.RadioButtonOff.Size = New System.Drawing.Size(290, 20)
         Me.RadioButtonOff.TabIndex = 0
         Me.RadioButtonOff.TabStop = True
         Me.RadioButtonOff.Text = "Disabled"
@@ -89,7 +89,7 @@ Partial Class PannelloRing
         '
         Me.RadioButtonToggle.Location = New System.Drawing.Point(14, 34)
         Me.RadioButtonToggle.Name = "RadioButtonToggle"
-        Me.RadioButtonToggle.Size = New System.Drawing.Size(300, 20)
+        Me.RadioButtonToggle.Size = New System.Drawing.Size(290, 20)
         Me.RadioButtonToggle.TabIndex = 1
         Me.RadioButtonToggle.Text = "Switch the output on each ring"
         '
@@ -97,7 +97,7 @@ Partial Class PannelloRing
         '
         Me.RadioButtonPulse.Location = New System.Drawing.Point(14, 58)
         Me.RadioButtonPulse.Name = "RadioButtonPulse"
-        Me.RadioButtonPulse.Size = New System.Drawing.Size(300, 20)
+        Me.RadioButtonPulse.Size = New System.Drawing.Size(290, 20)
         Me.RadioButtonPulse.TabIndex = 2
         Me.RadioButtonPulse.Text = "Pulse the output on each ring"
         '
@@ -181,6 +181,8 @@ Partial Class PannelloRing
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoSize = True
+        Me.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.BackColor = System.Drawing.Color.White
         Me.Controls.Add(Me.AdvancedPanel1)
         Me.Controls.Add(Me.AdvancedPanel2)
