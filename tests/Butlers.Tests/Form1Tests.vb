@@ -91,6 +91,17 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub AfterASaveTheReadingShowsInTheSavedInputMode()
+        device.WriteIni("ADC=10081")
+        Dim form As Butlers.Form1 = NewForm()
+        form.PollDevice()
+        Find(Of RadioButton)(form.PannelloAnalogico1, "RadioButtonPT100").Checked = True
+        Assert.True(form.SaveToDevice())
+        form.PollDevice()
+        Assert.Equal("0.0°C", Find(Of Label)(form.PannelloAnalogico1, "display").Text)
+    End Sub
+
+    <Fact>
     Public Sub AFileKeepsTheWholeConfiguration()
         Dim file As String = Path.GetTempFileName()
         Dim form As Butlers.Form1 = NewForm()
