@@ -423,18 +423,23 @@ Partial Public Class Form1
 #Region "Menus"
 
     Private Sub ToolStripMenuItem2_STAMPA_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2_STAMPA.Click
-        Using preview As New PrintPreviewDialog With {.Document = PagePrintDocument()}
-            preview.ShowDialog(Me)
+        Using dialog As New PrintDialog With {.Document = PagePrintDocument()}
+            If dialog.ShowDialog(Me) = DialogResult.OK Then dialog.Document.Print()
         End Using
     End Sub
 
     ''' <summary>
-    ''' A document that prints a picture of the page on screen, shrunk to fit the margins.
+    ''' A document that prints a picture of the page as seen on screen (repainted where the menu
+    ''' covered it), shrunk to fit the margins.
     ''' </summary>
     Friend Function PagePrintDocument() As Printing.PrintDocument
         Dim page As TabPage = TabControl1.SelectedTab
         Dim picture As New Bitmap(page.Width, page.Height)
-        page.DrawToBitmap(picture, New Rectangle(0, 0, page.Width, page.Height))
+        page.Refresh()
+        Application.DoEvents()
+        Using screen As Graphics = Graphics.FromImage(picture)
+            screen.CopyFromScreen(page.PointToScreen(Point.Empty), Point.Empty, page.Size)
+        End Using
         Dim document As New Printing.PrintDocument
         AddHandler document.PrintPage, Sub(s As Object, args As Printing.PrintPageEventArgs)
                                            Dim scale As Single = Math.Min(1, Math.Min(args.MarginBounds.Width / picture.Width, args.MarginBounds.Height / picture.Height))

@@ -13,8 +13,8 @@ Public Class MenuTests
     End Sub
 
     ''' <summary>
-    ''' This machine has no printer, which Print and the preview need under Mono, so the page is
-    ''' printed on a picture by raising the document's PrintPage directly.
+    ''' The page is printed on a picture by raising the document's PrintPage directly. The status
+    ''' page's panels have orange borders and titles, which its background lacks.
     ''' </summary>
     <Fact>
     Public Sub ThePrintoutDrawsThePageOnScreen()
@@ -28,6 +28,8 @@ Public Class MenuTests
         Assert.Equal(Color.Magenta.ToArgb(), paper.GetPixel(50, 50).ToArgb())
         Assert.NotEqual(Color.Magenta.ToArgb(), paper.GetPixel(110, 110).ToArgb())
         Assert.Equal(Color.Magenta.ToArgb(), paper.GetPixel(800, 1050).ToArgb())
+        Dim printed = From x In Enumerable.Range(100, 650) From y In Enumerable.Range(100, 900) Select paper.GetPixel(x, y)
+        Assert.Contains(printed, Function(pixel) pixel.R - pixel.B > 150 AndAlso pixel.G > 100)
     End Sub
 
     ''' <summary>
