@@ -397,7 +397,7 @@ Public Partial Class ClassStatus
     ''' <remarks></remarks>
     Public ReadOnly Property ErrorCode As Byte
         Get
-            Return databytes1(61)
+            Return databytes1(61) And &HF
         End Get
     End Property
 
@@ -412,7 +412,7 @@ Public Partial Class ClassStatus
     ''' <remarks></remarks>
     Public ReadOnly Property LedCode As Byte
         Get
-            Return databytes1(61)
+            Return databytes1(61) >> 4
         End Get
     End Property
 
@@ -448,7 +448,7 @@ Public Partial Class ClassStatus
     Public ReadOnly Property PURCHASE_DATE As String
         Get
             ' This reads eight characters from offset 3 and keeps only letters and digits, so
-            ' "13/03/20" becomes "130320" before the yyMMdd parse. Any other length, or any letter
+            ' "13/03/20" becomes "130320" before the ddMMyy parse. Any other length, or any letter
             ' left in the text, gives "Not available".
             Dim myStringdata As String = ByteToString(3, 8)
 
@@ -458,7 +458,7 @@ Public Partial Class ClassStatus
                     If Not Char.IsDigit(tiles) Then Return "Not available"
                 Next
 
-                Dim mydata As DateTime = DateTime.ParseExact(myStringdata, "yyMMdd", System.Globalization.CultureInfo.CurrentCulture.DateTimeFormat)
+                Dim mydata As DateTime = DateTime.ParseExact(myStringdata, "ddMMyy", System.Globalization.CultureInfo.CurrentCulture.DateTimeFormat)
                 Return mydata.ToShortDateString
             End If
 

@@ -37,14 +37,17 @@ Public Class StatusTests
         Put(page1, 28, "356938035643809")
         Put(page1, 43, "SMSB221T204")
         Put(page1, 55, "22210")
+        page1(61) = &H52
         page2(1) = 1
         page2(2) = 2
-        Put(page2, 3, "20/03/13")
+        Put(page2, 3, "13/03/20")
         Put(page2, 11, "+393359609600")
         Dim status As New ClassStatus(page1, page2)
         Assert.Equal("356938035643809", status.IMEI)
         Assert.Equal("SMSB221T204", status.VERSION)
         Assert.Equal("22210", status.Curr_Operator)
+        Assert.Equal(5, status.LedCode)
+        Assert.Equal(2, status.ErrorCode)
         Assert.Equal(258, status.SMS_COUNTER)
         Assert.Equal(New Date(2020, 3, 13).ToShortDateString(), status.PURCHASE_DATE)
         Assert.Equal("393359609600", status.SMS_CENTER)
