@@ -66,7 +66,9 @@ Public Class ImageButton
             End If
         Else
             If myimage IsNot Nothing Then
-                e.Graphics.DrawImageUnscaledAndClipped(ConvertToGrayscale(myimage), New Rectangle(2, 6, 32, 32))
+                Using gray As Bitmap = ConvertToGrayscale(myimage)
+                    e.Graphics.DrawImageUnscaledAndClipped(gray, New Rectangle(2, 6, 32, 32))
+                End Using
             End If
         End If
     End Sub
@@ -79,7 +81,7 @@ Public Class ImageButton
                 Dim luma As Integer = CInt((CInt(bm.GetPixel(x, y).R) + bm.GetPixel(x, y).G +
                                            bm.GetPixel(x, y).B) / 3)
                 If luma = 0 Then luma = 255
-                bm.SetPixel(x, y, Color.FromArgb(luma, luma, luma))
+                bm.SetPixel(x, y, Color.FromArgb(bm.GetPixel(x, y).A, luma, luma, luma))
             Next
         Next
         Return bm

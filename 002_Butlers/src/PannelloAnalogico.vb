@@ -14,7 +14,7 @@ Partial Class PannelloAnalogico
         Set(ByVal value As Butler.Sensors)
             sensors = value
             ' The display format follows lastloaded, the mode last set through ADC_MODE, not the
-            ' radio button currently checked. Modes with no case here leave the display unchanged.
+            ' radio button currently checked.
             Select Case (lastloaded)
                 Case adc_modes.PT100
                     If (value.OutOfRange = True) Then
@@ -63,7 +63,7 @@ Partial Class PannelloAnalogico
                                                 Sub(x)
                                                     x.Text = value.Voltage & "V"
                                                 End Sub) '// call action
-                Case adc_modes.E4_20V
+                Case adc_modes.E0_20V, adc_modes.E4_20V
                     InvokeControl(Of Label)(display,
                                                Sub(x)
                                                    x.Text = value.Current & "mA"
@@ -143,7 +143,7 @@ Partial Class PannelloAnalogico
             ' formatted for the new mode.
             lastloaded = value
             ' If a button already has the requested state, setting Checked again raises no
-            ' CheckedChanged. This is why the call back from RadioButton420_CheckedChanged does
+            ' CheckedChanged. This is why the call back from the CheckedChanged handlers does
             ' not loop.
             Select Case (value)
                 Case adc_modes.E0_05V
@@ -213,8 +213,7 @@ Partial Class PannelloAnalogico
 
     Private Sub RadioButton420_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton420.CheckedChanged
         If (RadioButton420.Checked = True) Then
-            ' Only this handler also sets ADC_MODE, so a 4-20mA click updates lastloaded and the
-            ' picture. A click on any other button leaves them as they were.
+            ' Each button's handler sets ADC_MODE, so a click updates lastloaded and the picture.
             ADC_MODE = adc_modes.E4_20V
             ' Unchecking hides the calibration panel through CheckBox1_CheckedChanged.
             CheckBox1.Visible = False
@@ -224,6 +223,7 @@ Partial Class PannelloAnalogico
 
     Private Sub RadioButton05_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton05.CheckedChanged
         If (RadioButton05.Checked = True) Then
+            ADC_MODE = adc_modes.E0_05V
             CheckBox1.Visible = False
             CheckBox1.Checked = False
         End If
@@ -232,6 +232,7 @@ Partial Class PannelloAnalogico
 
     Private Sub RadioButton010_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton010.CheckedChanged
         If (RadioButton010.Checked = True) Then
+            ADC_MODE = adc_modes.E0_10V
             CheckBox1.Visible = False
             CheckBox1.Checked = False
         End If
@@ -240,6 +241,7 @@ Partial Class PannelloAnalogico
 
     Private Sub RadioButton020_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton020.CheckedChanged
         If (RadioButton020.Checked = True) Then
+            ADC_MODE = adc_modes.E0_20V
             CheckBox1.Visible = False
             CheckBox1.Checked = False
         End If
@@ -248,6 +250,7 @@ Partial Class PannelloAnalogico
 
     Private Sub RadioButtonPT100_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButtonPT100.CheckedChanged
         If (RadioButtonPT100.Checked = True) Then
+            ADC_MODE = adc_modes.PT100
             ' The checkbox is not reset here, so the calibration panel stays open when switching
             ' between PT100 and PT1000.
             CheckBox1.Visible = True
@@ -257,6 +260,7 @@ Partial Class PannelloAnalogico
 
     Private Sub RadioButtonPT1000_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButtonPT1000.CheckedChanged
         If (RadioButtonPT1000.Checked = True) Then
+            ADC_MODE = adc_modes.PT1000
             CheckBox1.Visible = True
         End If
     End Sub

@@ -4,6 +4,7 @@ Public Class PannelloIngressi
     WriteOnly Property _Language(ByVal model As Integer) As System.Resources.ResourceManager
 
         Set(ByVal lg As System.Resources.ResourceManager)
+            Modello = model
 
             ' A null resource manager leaves every caption and section visibility as it was.
             If Not lg Is Nothing Then

@@ -24,8 +24,7 @@ Public Class PannelloSim
                     Try
                         currentRow = MyReader.ReadFields()
                         ' The fields are code, country and operator name. A line with fewer than
-                        ' two fields is not a MalformedLineException, so the outer Catch handles
-                        ' it and the remaining lines are not loaded.
+                        ' two fields is skipped like a malformed one.
                         If Not ComboBoxCountry.Items.Contains(currentRow(1)) Then ComboBoxCountry.Items.Add(currentRow(1))
                         cmd = New DataGridViewRow
                         cmd.Resizable = DataGridViewTriState.False
@@ -33,7 +32,7 @@ Public Class PannelloSim
                         cmd.CreateCells(Me.DataGridView1, currentRow)
                         cmd.Height = Me.DataGridView1.RowTemplate.Height
                         Me.DataGridView1.Rows.Add(cmd)
-                    Catch ex As Microsoft.VisualBasic.FileIO.MalformedLineException
+                    Catch ex As Exception When TypeOf ex Is Microsoft.VisualBasic.FileIO.MalformedLineException OrElse TypeOf ex Is IndexOutOfRangeException
                         Console.WriteLine("Line " & ex.Message & " is invalid.  Skipping")
                     End Try
                 End While

@@ -193,7 +193,7 @@ Public Class PannelloStato
                     MyReader.Close()
                     Return (currentRow(2))
                 End If
-            Catch ex As Microsoft.VisualBasic.FileIO.MalformedLineException
+            Catch ex As Exception When TypeOf ex Is Microsoft.VisualBasic.FileIO.MalformedLineException OrElse TypeOf ex Is IndexOutOfRangeException
                 Console.WriteLine("Line " & ex.Message &
                     " is invalid.  Skipping")
             End Try

@@ -32,12 +32,14 @@ Public Class SmsTextbox
     Private Sub paint_number()
         Try
 
-            Me.CreateGraphics().ResetTransform()
-            ' This drawing does not persist, so it is redone on click, key and text change. The
-            ' white patch hides the previous count first; with 15 characters typed, 105 is shown.
-            Me.CreateGraphics().FillRectangle(Brushes.White, New Rectangle(Me.Width - 52, Me.Height - 20, 30, 15))
-            Me.CreateGraphics().DrawString(Me.MaxLength - Me.TextLength, Me.Font, Brushes.Red, Me.Width - 50I, _
-                                           Me.Height - 20I)
+            Using g As Graphics = Me.CreateGraphics()
+                g.ResetTransform()
+                ' This drawing does not persist, so it is redone on click, key and text change. The
+                ' white patch hides the previous count first; with 15 characters typed, 105 is shown.
+                g.FillRectangle(Brushes.White, New Rectangle(Me.Width - 52, Me.Height - 20, 30, 15))
+                g.DrawString(Me.MaxLength - Me.TextLength, Me.Font, Brushes.Red, Me.Width - 50I, _
+                             Me.Height - 20I)
+            End Using
         Catch ex As Exception
             Console.WriteLine("Error in paint_number: " & ex.Message)
         End Try

@@ -121,8 +121,9 @@ Function getFileMd5(ByVal filePath As String) As String
             Dim hash As Byte()
 
             bytes = File.ReadAllBytes(filePath)
-            Dim md5Provider As MD5CryptoServiceProvider = New MD5CryptoServiceProvider()
-            hash = md5Provider.ComputeHash(bytes)
+            Using md5Provider As MD5CryptoServiceProvider = New MD5CryptoServiceProvider()
+                hash = md5Provider.ComputeHash(bytes)
+            End Using
             ' BitConverter gives "AB-CD-…", so the dashes are removed.
             Return BitConverter.ToString(hash).Replace("-", "")
         Catch ex As Exception

@@ -34,6 +34,8 @@ Module fw_update_module
                     updform.Show(frm)
                     Return True
                 Else
+                    File.Delete(fwpath)
+                    File.Delete(blpath)
                     Return False
                 End If
             End If

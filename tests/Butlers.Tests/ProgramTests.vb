@@ -1,6 +1,6 @@
 ''' <summary>
 ''' The program's own rules: the firmware file's encoding, the operators list, the thermostat's
-''' tenths.
+''' tenths, the analog input's modes and the inputs page's model.
 ''' </summary>
 Public Class ProgramTests
 
@@ -41,6 +41,33 @@ Public Class ProgramTests
             Assert.Equal(15.0F, thermostat._ISTERESI_AUTOMATICO)
             thermostat._SOGLIA_AUTOMATICO = 150
             Assert.Equal(21, thermostat._SOGLIA_AUTOMATICO)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheReadingShowsInTheClickedInputMode()
+        Using analog As New Butlers.PannelloAnalogico
+            Dim reading As New Butler.Sensors
+            reading.Temperature = 21.5F
+            reading.Current = 12.5F
+            CType(analog.Controls.Find("RadioButtonPT100", True)(0), RadioButton).Checked = True
+            analog.ADC_VALUE = reading
+            Dim display As Label = CType(analog.Controls.Find("display", True)(0), Label)
+            Assert.Equal("21.5°C", display.Text)
+            CType(analog.Controls.Find("RadioButton020", True)(0), RadioButton).Checked = True
+            analog.ADC_VALUE = reading
+            Assert.Equal("12.5mA", display.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ModelOneHidesInputOne()
+        Using inputs As New Butlers.PannelloIngressi
+            inputs._INPUT1_TEXT_OPEN = "door open"
+            inputs._Language(1) = Butlers.My.Resources.Resources.ResourceManager
+            inputs._TMODE = 0
+            Assert.Equal("", inputs._INPUT1_TEXT_OPEN)
+            Assert.False(inputs.Controls.Find("Panel1", True)(0).Visible)
         End Using
     End Sub
 
