@@ -307,7 +307,6 @@ Partial Public Class Form1
     Friend Function SaveToDevice() As Boolean
         PanelsToSettings()
         If Not Butler.WriteEeprom(CurrentSettingsStatus.Eeprom, ButlerLibrary.PagesIndex.WriteHalfEepromPages) Then Return False
-        PannelloAnalogico1.ADC_MODE = CurrentSettingsStatus.adc_mode
         PannelloStato1.AddLinedebug(savedstr)
         Return True
     End Function
