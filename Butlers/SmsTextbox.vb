@@ -17,7 +17,7 @@ Public Class SmsTextbox
         paint_number()
     End Sub
 
-    Private Sub PasswordTextbox_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) _
+    Private Sub SmsTextbox_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) _
         Handles Me.KeyPress
         paint_number()
         ' Only printable ASCII (codes 32 to 126) and Backspace are accepted. Other characters are
