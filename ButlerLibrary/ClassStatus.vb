@@ -454,8 +454,8 @@ Public Partial Class ClassStatus
 
             If myStringdata.Length = 6 Then
 
-                For Each tiles As Char In myStringdata
-                    If Not Char.IsDigit(tiles) Then Return "Not available"
+                For Each carattere As Char In myStringdata
+                    If Not Char.IsDigit(carattere) Then Return "Not available"
                 Next
 
                 Dim mydata As DateTime = DateTime.ParseExact(myStringdata, "ddMMyy", System.Globalization.CultureInfo.CurrentCulture.DateTimeFormat)
@@ -494,15 +494,14 @@ Public Partial Class ClassStatus
     End Property
 
     ''' <summary>
-    ''' The second argument is passed to Substring as a length, not an end offset. Only letters and
-    ''' digits are kept, so null padding and separators disappear and the result can be shorter than
-    ''' the length asked for.
+    ''' Only letters and digits are kept, so null padding and separators disappear and the result
+    ''' can be shorter than the length asked for.
     ''' </summary>
-    Private Function ByteToString(ByVal start_index As Integer, ByVal stop_index As Integer) As String
+    Private Function ByteToString(ByVal start_index As Integer, ByVal length As Integer) As String
 
         Dim myvalue As String = ""
 
-        For Each carattere In System.Text.ASCIIEncoding.ASCII.GetString(databytes2).Substring(start_index, stop_index)
+        For Each carattere In System.Text.ASCIIEncoding.ASCII.GetString(databytes2).Substring(start_index, length)
             If Char.IsLetterOrDigit(carattere) Then
                 myvalue &= carattere
             End If
