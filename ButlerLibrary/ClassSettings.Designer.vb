@@ -154,8 +154,7 @@ Partial Public Class ClassSettings
         End Set
         Get
             Dim page As ClassEeprom.Page = myEEPROM(0)
-            Dim threshold As Integer = ByteConversion.BytesToWord(page.BYTE_0C, page.BYTE_0D)
-            Return threshold
+            Return ByteConversion.BytesToWord(page.BYTE_0C, page.BYTE_0D)
         End Get
     End Property
 
@@ -212,8 +211,7 @@ Partial Public Class ClassSettings
         End Set
         Get
             Dim page As ClassEeprom.Page = myEEPROM(0)
-            Dim threshold As Integer = ByteConversion.BytesToWord(page.BYTE_11, page.BYTE_12)
-            Return threshold
+            Return ByteConversion.BytesToWord(page.BYTE_11, page.BYTE_12)
         End Get
     End Property
 
@@ -573,9 +571,7 @@ Partial Public Class ClassSettings
         End Set
         Get
             Dim pageText As String = System.Text.Encoding.ASCII.GetString(myEEPROM(40).TOARRAY)
-            Dim smsText As String
-            smsText = pageText.Trim(ControlChars.NullChar)
-            Return smsText
+            Return pageText.Trim(ControlChars.NullChar)
         End Get
     End Property
 
@@ -587,7 +583,7 @@ Partial Public Class ClassSettings
             myEEPROM.WritePage(41, page)
         End Set
         Get
-            Return CUShort(ByteConversion.BytesToWord(myEEPROM(41).BYTE_00, myEEPROM(41).BYTE_01))
+            Return ByteConversion.BytesToWord(myEEPROM(41).BYTE_00, myEEPROM(41).BYTE_01)
         End Get
     End Property
 
@@ -599,7 +595,7 @@ Partial Public Class ClassSettings
             myEEPROM.WritePage(41, page)
         End Set
         Get
-            Return CUShort(ByteConversion.BytesToWord(myEEPROM(41).BYTE_02, myEEPROM(41).BYTE_03))
+            Return ByteConversion.BytesToWord(myEEPROM(41).BYTE_02, myEEPROM(41).BYTE_03)
         End Get
     End Property
 
@@ -678,15 +674,15 @@ Partial Public Class ClassSettings
     ''' <summary>
     ''' ottiene la stringa sms da eeprom
     ''' </summary>
-    ''' <param name="index1"></param>
+    ''' <param name="page"></param>
     ''' <returns></returns>
     ''' <remarks></remarks>
-    Private Function GetSMSString(ByVal index1 As Integer) As String
+    Private Function GetSMSString(ByVal page As Integer) As String
 
         Dim returnstring As String = ""
 
         For index As Integer = 0 To 59
-            Dim carattere As Char = ChrW(myEEPROM(index1).TOARRAY(index))
+            Dim carattere As Char = ChrW(myEEPROM(page).TOARRAY(index))
             If AscW(carattere) > &H1F And AscW(carattere) < &H7F Then
                 returnstring &= carattere
             End If
