@@ -14,7 +14,7 @@ Public Class PannelloSim
         ' Add any initialization after the InitializeComponent() call.
         Try
             Dim currentRow As String()
-            Dim cmd As DataGridViewRow
+            Dim row As DataGridViewRow
             Dim CSV_Operators As String
             Dim impostato As String
             CSV_Operators = My.Application.Info.DirectoryPath & "\operators.ini"
@@ -26,17 +26,17 @@ Public Class PannelloSim
                         ' The fields are code, country and operator name. A line with fewer than
                         ' two fields is skipped like a malformed one.
                         If Not ComboBoxCountry.Items.Contains(currentRow(1)) Then ComboBoxCountry.Items.Add(currentRow(1))
-                        cmd = New DataGridViewRow
-                        cmd.Resizable = DataGridViewTriState.False
+                        row = New DataGridViewRow
+                        row.Resizable = DataGridViewTriState.False
                         ' Fields fill the ID, Country and GSMOperator columns by position.
-                        cmd.CreateCells(Me.DataGridView1, currentRow)
-                        cmd.Height = Me.DataGridView1.RowTemplate.Height
-                        Me.DataGridView1.Rows.Add(cmd)
+                        row.CreateCells(Me.DataGridView1, currentRow)
+                        row.Height = Me.DataGridView1.RowTemplate.Height
+                        Me.DataGridView1.Rows.Add(row)
                     Catch ex As Exception When TypeOf ex Is Microsoft.VisualBasic.FileIO.MalformedLineException OrElse TypeOf ex Is IndexOutOfRangeException
                         Console.WriteLine("Line " & ex.Message & " is invalid.  Skipping")
                     End Try
                 End While
-                ' Row indexes change after this sort. Code that reads cmd.Index later sees the
+                ' Row indexes change after this sort. Code that reads row.Index later sees the
                 ' sorted order.
                 Me.DataGridView1.Sort(GSMOperator, ComponentModel.ListSortDirection.Ascending)
                 ComboBoxCountry.Sorted = True
@@ -89,11 +89,11 @@ Public Class PannelloSim
     End Property
 
     Public Function GetOperatorName(ByVal op_code As String) As String
-        For Each cmd As DataGridViewRow In DataGridView1.Rows
+        For Each row As DataGridViewRow In DataGridView1.Rows
             ' Val makes the comparison numeric, so "022" matches a cell holding "22". Non-numeric
             ' text becomes 0.
-            If cmd.Cells(0).Value = Val(op_code) Then
-                Return cmd.Cells(2).Value
+            If row.Cells(0).Value = Val(op_code) Then
+                Return row.Cells(2).Value
             End If
         Next
         Return ""
@@ -111,15 +111,15 @@ Public Class PannelloSim
     Private Function SearchOperator(ByVal code As String) As Boolean
         Try
             Me.DataGridView1.SuspendLayout()
-            For Each cmd As DataGridViewRow In DataGridView1.Rows
-                If cmd.Cells(0).Value = Val(code) Then
+            For Each row As DataGridViewRow In DataGridView1.Rows
+                If row.Cells(0).Value = Val(code) Then
                     ' The row may have been hidden by the country filter, so it is shown before it
                     ' is scrolled to and selected.
-                    cmd.Visible = True
-                    DataGridView1.FirstDisplayedScrollingRowIndex = cmd.Index
-                    cmd.Selected = True
+                    row.Visible = True
+                    DataGridView1.FirstDisplayedScrollingRowIndex = row.Index
+                    row.Selected = True
                     Dim indice As Integer
-                    indice = ComboBoxCountry.FindStringExact(cmd.Cells(1).Value)
+                    indice = ComboBoxCountry.FindStringExact(row.Cells(1).Value)
                     ' Changing the country re-runs the visibility filter in
                     ' ComboBoxCountry_SelectedIndexChanged.
                     If indice < ComboBoxCountry.Items.Count Then ComboBoxCountry.SelectedIndex = indice
@@ -156,11 +156,11 @@ Public Class PannelloSim
 
     'Seleziona una nazione
     Private Sub ComboBoxCountry_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxCountry.SelectedIndexChanged
-        For Each cmd As DataGridViewRow In DataGridView1.Rows
-            If cmd.Cells(1).Value <> ComboBoxCountry.Text Then
-                cmd.Visible = False
+        For Each row As DataGridViewRow In DataGridView1.Rows
+            If row.Cells(1).Value <> ComboBoxCountry.Text Then
+                row.Visible = False
             Else
-                cmd.Visible = True
+                row.Visible = True
             End If
         Next
 
@@ -254,8 +254,8 @@ Public Class PannelloSim
 
             ' Clearing the selection in automatic mode makes SelectionChanged reset the operator
             ' code to "".
-            For Each material As DataGridViewRow In DataGridView1.SelectedRows
-                material.Selected = False
+            For Each row As DataGridViewRow In DataGridView1.SelectedRows
+                row.Selected = False
             Next
             Me._modo_operatore = 0
         Else
