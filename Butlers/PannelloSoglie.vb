@@ -103,7 +103,6 @@ Public Class PannelloSoglie
         LabelAlarmT1_min.Text = mana.GetString("String702")
         Text2 = mana.GetString("String702")
         Text3 = mana.GetString("String704")
-        Text3 = mana.GetString("String704")
 
         calcolosoglie()
     End Sub

@@ -14,13 +14,13 @@ Public Class PannelloStato
             For Each debugmessage As String In loghistory
                 If debugmessage.Contains(";") Then
                     Dim timeevent As String = ""
-                    Dim temp As String = ""
+                    Dim message As String = ""
                     timeevent = Split(debugmessage, ";")(0)
-                    temp = Split(debugmessage, ";")(1)
+                    message = Split(debugmessage, ";")(1)
                     Dim row As New DataGridViewRow
                     row.Height = 18
                     row.Resizable = DataGridViewTriState.False
-                    row.CreateCells(DataGridView1, timeevent, temp)
+                    row.CreateCells(DataGridView1, timeevent, message)
                     row.ReadOnly = True
                     DataGridView1.Rows.Add(row)
                 End If
@@ -248,9 +248,7 @@ Public Class PannelloStato
         DataGridView1.Rows.Add(row)
 
         Try
-            Dim date8 As Date = Now
-            Dim date9 As String = date8.ToString("yy/MM/dd,HH:mm:ss")
-            Dim logstring As String = date9 & ";" & debugmessage
+            Dim logstring As String = Now.ToString("yy/MM/dd,HH:mm:ss") & ";" & debugmessage
             ' The file is appended to. A write failure is only written to the console, and the
             ' grid row stays.
             My.Computer.FileSystem.WriteAllText(My.Application.Info.DirectoryPath & "\gsmlog.dat", logstring & vbCrLf, True)
