@@ -68,7 +68,7 @@ Module fw_update_module
         End Try
     End Sub
 
-    Public Function ClearUpdateFiles()
+    Public Sub ClearUpdateFiles()
         Try
             updform.Close()
             ' FileIO.FileSystem itself: under Mono, My.Computer.FileSystem.DeleteFile with these options
@@ -78,7 +78,7 @@ Module fw_update_module
         Catch ex As Exception
             Console.WriteLine(ex.Message)
         End Try
-    End Function
+    End Sub
 
     Private Sub upgradeproc_OutputDataReceived(ByVal sender As Object, ByVal e As System.Diagnostics.DataReceivedEventArgs) Handles upgradeproc.OutputDataReceived
         If e.Data IsNot Nothing Then

@@ -1,7 +1,7 @@
 Public Class fwupdate_form
 
-    Public Function safeaddtext(ByVal text)
+    Public Sub safeaddtext(ByVal text)
         Utilità.InvokeControl(Me.TextBox1, Sub(x) x.AppendText(text & vbCrLf))
-    End Function
+    End Sub
 
 End Class
