@@ -457,8 +457,8 @@ Partial Public Class ClassSettings
                     secondPage &= value(5).Numero.PadRight(20, ControlChars.NullChar)
                 End If
             Next
-            firstPage = firstPage.PadRight(64, ControlChars.NullChar)
-            secondPage = secondPage.PadRight(64, ControlChars.NullChar)
+            firstPage = firstPage.PadRight(ClassEeprom.PageSize, ControlChars.NullChar)
+            secondPage = secondPage.PadRight(ClassEeprom.PageSize, ControlChars.NullChar)
             myEEPROM.WritePage(10, firstPage)
             myEEPROM.WritePage(11, secondPage)
         End Set
@@ -637,8 +637,8 @@ Partial Public Class ClassSettings
                         names &= value(index + 2).Nome.PadRight(20, ControlChars.NullChar)
                     End If
                 End If
-                numbers = numbers.PadRight(64, ControlChars.NullChar)
-                names = names.PadRight(64, ControlChars.NullChar)
+                numbers = numbers.PadRight(ClassEeprom.PageSize, ControlChars.NullChar)
+                names = names.PadRight(ClassEeprom.PageSize, ControlChars.NullChar)
                 namePages.Add(names)
                 numberPages.Add(numbers)
             Next

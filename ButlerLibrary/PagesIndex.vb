@@ -517,7 +517,7 @@ Public Module PagesIndex
     Public Function WriteFullEepromPages(Optional ByVal AdminMode As Boolean = False) As Integer()
         Dim lList As New List(Of Integer)
         ' The range is inclusive: 305 pages before any removal.
-        For i = 0 To 304
+        For i = 0 To ClassEeprom.PageCount - 1
             lList.Add(i)
         Next
         ' Remove drops the value 41, not index 41, so the list becomes 0..40, 42..304 with 304
@@ -531,8 +531,6 @@ Public Module PagesIndex
             ' start would make this drop a different page.
             lList.RemoveAt(8)
         End If
-        WriteFullEepromPages = lList.ToArray
-
-        Return WriteFullEepromPages
+        Return lList.ToArray
     End Function
 End Module
